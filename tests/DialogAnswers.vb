@@ -13,7 +13,7 @@ Public Class DialogAnswers
     Private WithEvents Ticker As New Timer With {.Interval = 50}
     Private extra As Integer
 
-    Public Sub New(ParamArray answers() As Action(Of Form))
+    Private Sub New(answers() As Action(Of Form))
         For Each answer In answers
             steps.Enqueue(answer)
         Next
@@ -40,10 +40,15 @@ Public Class DialogAnswers
         dialog.AcceptButton.PerformClick()
     End Sub
 
-    ''' <summary>Fails unless every step ran and no other window came up.</summary>
-    Public Sub AssertAllAnswered()
-        Assert.Equal(0, steps.Count)
-        Assert.Equal(0, extra)
+    ''' <summary>
+    ''' Runs the action with these answers, then fails unless every step ran and no other window came up.
+    ''' </summary>
+    Public Shared Sub Run(action As Action, ParamArray answers() As Action(Of Form))
+        Using dialogs As New DialogAnswers(answers)
+            action()
+            Assert.Equal(0, dialogs.steps.Count)
+            Assert.Equal(0, dialogs.extra)
+        End Using
     End Sub
 
     Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick

@@ -45,10 +45,7 @@ Public Class FormTagListTests
     <Fact>
     Public Sub AddRefusesAnIdOverSixCharacters()
         AddTag("ABCDEF", form.CodedRadioButton)
-        Using answers As New DialogAnswers(AddressOf DialogAnswers.Accept)
-            AddTag("ABCDEFG", form.CodedRadioButton)
-            answers.AssertAllAnswered()
-        End Using
+        DialogAnswers.Run(Sub() AddTag("ABCDEFG", form.CodedRadioButton), AddressOf DialogAnswers.Accept)
         Assert.Equal({"c,75.0,1000,ABCDEF"}, ListedTags())
         Assert.Equal("1", form.TagCountLabel.Text)
     End Sub
@@ -66,10 +63,7 @@ Public Class FormTagListTests
     <Fact>
     Public Sub DeleteWithNothingSelectedShowsTheErrorAndKeepsTheCount()
         AddTag("A1", form.CodedRadioButton)
-        Using answers As New DialogAnswers(AddressOf DialogAnswers.Accept)
-            form.DelButton.PerformClick()
-            answers.AssertAllAnswered()
-        End Using
+        DialogAnswers.Run(AddressOf form.DelButton.PerformClick, AddressOf DialogAnswers.Accept)
         Assert.Equal(1, form.ListBox1.Items.Count)
         Assert.Equal("1", form.TagCountLabel.Text)
     End Sub
@@ -79,10 +73,8 @@ Public Class FormTagListTests
         Dim taglist = Path.Combine(folder, "edit.lst")
         File.WriteAllLines(taglist, {"c,75.0,1000,F12", "xx", "t,75.0,1000,T1"})
         AddTag("OLD", form.CodedRadioButton)
-        Using answers As New DialogAnswers(Sub(dialog) DialogAnswers.ChooseFile(dialog, taglist))
-            form.OpenListMenuItem.PerformClick()
-            answers.AssertAllAnswered()
-        End Using
+        DialogAnswers.Run(AddressOf form.OpenListMenuItem.PerformClick,
+                          Sub(dialog) DialogAnswers.ChooseFile(dialog, taglist))
         Assert.Equal({"c,75.0,1000,F12", "t,75.0,1000,T1"}, ListedTags())
         Assert.Equal("3", form.TagCountLabel.Text)
         Assert.Equal(3, MainModule.number_of_tags)
@@ -94,13 +86,13 @@ Public Class FormTagListTests
         Dim opened = Path.Combine(folder, "old.lst")
         Dim saved = Path.Combine(folder, "new.lst")
         File.WriteAllLines(opened, {"c,75.0,1000,F12"})
-        Using answers As New DialogAnswers(Sub(dialog) DialogAnswers.ChooseFile(dialog, opened),
-                                           Sub(dialog) DialogAnswers.ChooseFile(dialog, saved))
-            form.OpenListMenuItem.PerformClick()
-            AddTag("T1", form.TemperatureRadioButton)
-            form.DoneButton.PerformClick()
-            answers.AssertAllAnswered()
-        End Using
+        DialogAnswers.Run(Sub()
+                              form.OpenListMenuItem.PerformClick()
+                              AddTag("T1", form.TemperatureRadioButton)
+                              form.DoneButton.PerformClick()
+                          End Sub,
+                          Sub(dialog) DialogAnswers.ChooseFile(dialog, opened),
+                          Sub(dialog) DialogAnswers.ChooseFile(dialog, saved))
         Assert.Equal({"c,75.0,1000,F12", "t,75.0,1000,T1"}, File.ReadAllLines(saved))
         Assert.Equal(saved, MainModule.SaveFileName)
         Assert.False(form.Visible)
@@ -109,10 +101,7 @@ Public Class FormTagListTests
     <Fact>
     Public Sub SaveAndCloseFromTheMenuKeepsTheFormOpenWhenCancelled()
         AddTag("A1", form.CodedRadioButton)
-        Using answers As New DialogAnswers(Sub(dialog) dialog.Close())
-            form.MenuItem2.PerformClick()
-            answers.AssertAllAnswered()
-        End Using
+        DialogAnswers.Run(AddressOf form.MenuItem2.PerformClick, Sub(dialog) dialog.Close())
         Assert.True(form.Visible)
         Assert.Equal({"c,75.0,1000,A1"}, ListedTags())
         Assert.Empty(Directory.GetFiles(folder))
