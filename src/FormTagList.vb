@@ -137,9 +137,11 @@ Public Class FormTagList
                 BottomLabel.Text = "Taglist Complete!"
                 FileClose(1)
             Catch exc As Exception
+                FileClose(1)
                 MessageBox.Show(exc.Message)
+                ' A write error keeps the form open with its list, as a cancelled dialog does.
+                Exit Sub
             End Try
-            ' The form closes even after a write error; only a cancelled dialog keeps it open.
             Me.Close()
         End If
     End Sub

@@ -99,6 +99,19 @@ Public Class FormTagListTests
     End Sub
 
     <Fact>
+    Public Sub DoneKeepsTheFormAndItsListWhenTheFileCannotBeWritten()
+        Dim saved = Path.Combine(folder, "new.lst")
+        AddTag("A1", form.CodedRadioButton)
+        DialogAnswers.Run(AddressOf form.DoneButton.PerformClick,
+                          Sub(dialog) DialogAnswers.ChooseFile(dialog, Path.Combine(folder, "missing", "new.lst")),
+                          AddressOf DialogAnswers.Accept)
+        Assert.True(form.Visible)
+        DialogAnswers.Run(AddressOf form.DoneButton.PerformClick, Sub(dialog) DialogAnswers.ChooseFile(dialog, saved))
+        Assert.Equal({"c,75.0,1000,A1"}, File.ReadAllLines(saved))
+        Assert.False(form.Visible)
+    End Sub
+
+    <Fact>
     Public Sub SaveAndCloseFromTheMenuKeepsTheFormOpenWhenCancelled()
         AddTag("A1", form.CodedRadioButton)
         DialogAnswers.Run(AddressOf form.MenuItem2.PerformClick, Sub(dialog) dialog.Close())
