@@ -82,11 +82,12 @@ Public Class FormTagList
 
             TagCount = 0
             While Not EOF(1)
-                ' Every line read is counted, including lines of two characters or fewer that are
-                ' not added to the list.
-                TagCount = TagCount + 1
+                ' Lines of two characters or fewer, such as blank ones, are neither listed nor counted.
                 line = LineInput(1)
-                If Len(line) > 2 Then ListBox1.Items.Add(line)
+                If Len(line) > 2 Then
+                    ListBox1.Items.Add(line)
+                    TagCount = TagCount + 1
+                End If
             End While
             number_of_tags = TagCount
             TagCountLabel.Text = TagCount

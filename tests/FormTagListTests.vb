@@ -69,15 +69,15 @@ Public Class FormTagListTests
     End Sub
 
     <Fact>
-    Public Sub OpenListsLongerLinesAndCountsEveryLine()
+    Public Sub OpenListsAndCountsOnlyTheLongerLines()
         Dim taglist = Path.Combine(folder, "edit.lst")
         File.WriteAllLines(taglist, {"c,75.0,1000,F12", "xx", "t,75.0,1000,T1"})
         AddTag("OLD", form.CodedRadioButton)
         DialogAnswers.Run(AddressOf form.OpenListMenuItem.PerformClick,
                           Sub(dialog) DialogAnswers.ChooseFile(dialog, taglist))
         Assert.Equal({"c,75.0,1000,F12", "t,75.0,1000,T1"}, ListedTags())
-        Assert.Equal("3", form.TagCountLabel.Text)
-        Assert.Equal(3, MainModule.number_of_tags)
+        Assert.Equal("2", form.TagCountLabel.Text)
+        Assert.Equal(2, MainModule.number_of_tags)
         Assert.Equal(taglist, MainModule.OpenFileName2)
     End Sub
 
