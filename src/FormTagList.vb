@@ -16,7 +16,7 @@ Public Class FormTagList
 
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         Dim Response As MsgBoxResult
-        ' An empty ID passes this check and is added.
+        If NameTextBox.Text = "" Then Exit Sub
         If Len(NameTextBox.Text) > 6 Then
             Response = MsgBox("Fish name must not exceed 6 characters")
             Exit Sub
