@@ -117,16 +117,16 @@ Public Class FormTagList
         BottomLabel.Text = ""
         BottomLabel.Refresh()
         Dim i As Integer
-        Dim dlgOpen As New SaveFileDialog()
+        Dim dlgSave As New SaveFileDialog()
         Dim strFilter As String = "Taglist Files (*.lst)|*.lst"
         Dim dlgResult As DialogResult
-        dlgOpen.Filter = strFilter
-        dlgOpen.DefaultExt = ".lst"
-        dlgOpen.FileName = ""
-        dlgOpen.InitialDirectory = StudyPath
-        dlgResult = dlgOpen.ShowDialog()
+        dlgSave.Filter = strFilter
+        dlgSave.DefaultExt = ".lst"
+        dlgSave.FileName = ""
+        dlgSave.InitialDirectory = StudyPath
+        dlgResult = dlgSave.ShowDialog()
         If dlgResult = Windows.Forms.DialogResult.OK Then
-            SaveFileName = dlgOpen.FileName
+            SaveFileName = dlgSave.FileName
             If SaveFileName = "" Then
                 Exit Sub
             End If
