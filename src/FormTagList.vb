@@ -15,10 +15,9 @@ Public Class FormTagList
     End Sub
 
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
-        Dim Response As MsgBoxResult
         If NameTextBox.Text = "" Then Exit Sub
         If Len(NameTextBox.Text) > 6 Then
-            Response = MsgBox("Fish name must not exceed 6 characters")
+            MsgBox("Fish name must not exceed 6 characters")
             Exit Sub
         End If
         TagCount = TagCount + 1
