@@ -33,7 +33,7 @@ Public Class DialogAnswers
                 boxes.Enqueue(child)
             Next
         End While
-        dialog.AcceptButton.PerformClick()
+        Accept(dialog)
     End Sub
 
     Public Shared Sub Accept(dialog As Form)
